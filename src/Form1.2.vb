@@ -67,6 +67,19 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Keeps J_arc_Goal in step with the goal box. While the region is checked, its goal arc is
+    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' </summary>
+    Private Sub J_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles J_goal.SelectedIndexChanged
+        J_arc_Goal = Val(J_goal.Text)
+        If chkJ.Checked Then
+            jaf = 10 * (J_arc_Goal + 2)
+        End If
+        af = jaf + caf + laf + aaf + maf + eaf
+        arc_after.Text = af & " arc"
+    End Sub
+
+    ''' <summary>
     ''' Daily growth must be at most 14. A larger value is replaced with the last accepted one kept
     ''' in Jts.
     ''' </summary>
@@ -238,6 +251,19 @@ Partial Public Class Form1
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Checks or unchecks every region at once. Click, not CheckedChanged, because the region
+    ''' handlers set chk_all.Checked themselves.
+    ''' </summary>
+    Private Sub chk_all_Click(sender As Object, e As EventArgs) Handles chk_all.Click
+        chkJ.Checked = chk_all.Checked
+        chkc.Checked = chk_all.Checked
+        chkl.Checked = chk_all.Checked
+        chka.Checked = chk_all.Checked
+        chkm.Checked = chk_all.Checked
+        chke.Checked = chk_all.Checked
     End Sub
 
     Private Sub akc_Click(sender As Object, e As EventArgs) Handles akc.Click

@@ -179,6 +179,19 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Keeps C_arc_Goal in step with the goal box. While the region is checked, its goal arc is
+    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' </summary>
+    Private Sub C_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles C_goal.SelectedIndexChanged
+        C_arc_Goal = Val(C_goal.Text)
+        If chkc.Checked Then
+            caf = 10 * (C_arc_Goal + 2)
+        End If
+        af = jaf + caf + laf + aaf + maf + eaf
+        arc_after.Text = af & " arc"
+    End Sub
+
+    ''' <summary>
     ''' Turning the region on restores its controls and its share of both arc totals and the cost
     ''' total. Turning it off zeroes them.
     ''' </summary>
@@ -439,6 +452,19 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Keeps L_arc_Goal in step with the goal box. While the region is checked, its goal arc is
+    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' </summary>
+    Private Sub L_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles L_goal.SelectedIndexChanged
+        L_arc_Goal = Val(L_goal.Text)
+        If chkl.Checked Then
+            laf = 10 * (L_arc_Goal + 2)
+        End If
+        af = jaf + caf + laf + aaf + maf + eaf
+        arc_after.Text = af & " arc"
+    End Sub
+
+    ''' <summary>
     ''' This uses the same check and rollback as C_grow_TextChanged, with Lls and Lgs.
     ''' </summary>
     Private Sub L_grow_TextChanged(sender As Object, e As EventArgs) Handles L_grow.TextChanged
@@ -627,6 +653,19 @@ Partial Public Class Form1
         Else
             lbl_agrow.Text = A_arc_G & "/" & (A_arc_L * A_arc_L + 11) & " (" & Math.Round(A_arc_G / (A_arc_L * A_arc_L + 11) * 100, 1) & "%)"
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps A_arc_Goal in step with the goal box. While the region is checked, its goal arc is
+    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' </summary>
+    Private Sub A_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles A_goal.SelectedIndexChanged
+        A_arc_Goal = Val(A_goal.Text)
+        If chka.Checked Then
+            aaf = 10 * (A_arc_Goal + 2)
+        End If
+        af = jaf + caf + laf + aaf + maf + eaf
+        arc_after.Text = af & " arc"
     End Sub
 
 End Class

@@ -195,6 +195,19 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Keeps M_arc_Goal in step with the goal box. While the region is checked, its goal arc is
+    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' </summary>
+    Private Sub M_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles M_goal.SelectedIndexChanged
+        M_arc_Goal = Val(M_goal.Text)
+        If chkm.Checked Then
+            maf = 10 * (M_arc_Goal + 2)
+        End If
+        af = jaf + caf + laf + aaf + maf + eaf
+        arc_after.Text = af & " arc"
+    End Sub
+
     Private Sub M_grow_TextChanged(sender As Object, e As EventArgs) Handles M_grow.TextChanged
         M_arc_L = Val(M_level.Text)
         M_arc_G = Val(M_grow.Text)
@@ -366,6 +379,19 @@ Partial Public Class Form1
             lbl_egrow.Text = E_arc_G & "/" & E_arc_L * E_arc_L + 11 & " (" & Math.Round(E_arc_G / (E_arc_L * E_arc_L + 11) * 100, 1) & "%)"
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps E_arc_Goal in step with the goal box. While the region is checked, its goal arc is
+    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' </summary>
+    Private Sub E_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles E_goal.SelectedIndexChanged
+        E_arc_Goal = Val(E_goal.Text)
+        If chke.Checked Then
+            eaf = 10 * (E_arc_Goal + 2)
+        End If
+        af = jaf + caf + laf + aaf + maf + eaf
+        arc_after.Text = af & " arc"
     End Sub
 
     Private Sub E_grow_TextChanged(sender As Object, e As EventArgs) Handles E_grow.TextChanged

@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         total_m.Text = "0 메소"
-        dtp.Text = Now
+        dtp.Value = Now
         txt_ag.Text = CStr(0)
         ' Inputs start disabled and group captions greyed. Only the checkboxes keep the normal
         ' text colour.
@@ -135,6 +135,7 @@ Partial Public Class Form1
     ''' each checked region below level 20.
     ''' </summary>
     Private Sub mb_Click(sender As Object, e As EventArgs) Handles mb.Click
+        nDate = dtp.Value
         ' CInt throws on empty or non-numeric level and goal text, unlike Val on the growth and
         ' daily-gain boxes.
         J_arc_L = CInt(J_level.Text)
@@ -256,9 +257,9 @@ Partial Public Class Form1
                     ' starts again from the current level.
                     ja = J_arc_L
 
-                    ' This can be fractional. It is rounded up when shown, so a partial day counts
-                    ' as a full day.
-                    jday = jag / J_arc_T
+                    ' Rounded up here, before the Integer field would round it to the nearest day,
+                    ' so a partial day counts as a full day.
+                    jday = Math.Ceiling(jag / J_arc_T)
                     While J_arc_Goal > ja
                         ' Cost of each step up from level ja. Level 1 to 3 costs 9,500,000 +
                         ' 16,630,000 = 26,130,000.
@@ -282,7 +283,7 @@ Partial Public Class Form1
                     End While
                     ca = C_arc_L
 
-                    cday = cag / C_arc_T
+                    cday = Math.Ceiling(cag / C_arc_T)
                     While C_arc_Goal > ca
                         ' The other regions share this cost rate, which differs from the first
                         ' region's rate.
@@ -305,7 +306,7 @@ Partial Public Class Form1
                     End While
                     la = L_arc_L
 
-                    lday = lag / L_arc_T
+                    lday = Math.Ceiling(lag / L_arc_T)
                     While L_arc_Goal > la
                         lm += 12440000 + 6600000 * la
                         la += 1
@@ -326,7 +327,7 @@ Partial Public Class Form1
                     End While
                     aa = A_arc_L
 
-                    aday = aag / A_arc_T
+                    aday = Math.Ceiling(aag / A_arc_T)
                     While A_arc_Goal > aa
                         am += 12440000 + 6600000 * aa
                         aa += 1
@@ -347,7 +348,7 @@ Partial Public Class Form1
                     End While
                     ma = M_arc_L
 
-                    mday = mag / M_arc_T
+                    mday = Math.Ceiling(mag / M_arc_T)
                     While M_arc_Goal > ma
                         mm += 12440000 + 6600000 * ma
                         ma += 1
@@ -368,7 +369,7 @@ Partial Public Class Form1
                     End While
                     ea = E_arc_L
 
-                    eday = eag / E_arc_T
+                    eday = Math.Ceiling(eag / E_arc_T)
                     While E_arc_Goal > ea
                         em += 12440000 + 6600000 * ea
                         ea += 1
