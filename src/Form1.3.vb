@@ -179,8 +179,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Keeps C_arc_Goal in step with the goal box. While the region is checked, its goal arc is
-    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' This follows the same steps as J_goal_SelectedIndexChanged, for the C controls.
     ''' </summary>
     Private Sub C_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles C_goal.SelectedIndexChanged
         C_arc_Goal = Val(C_goal.Text)
@@ -452,8 +451,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Keeps L_arc_Goal in step with the goal box. While the region is checked, its goal arc is
-    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' This follows the same steps as J_goal_SelectedIndexChanged, for the L controls.
     ''' </summary>
     Private Sub L_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles L_goal.SelectedIndexChanged
         L_arc_Goal = Val(L_goal.Text)
@@ -656,8 +654,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Keeps A_arc_Goal in step with the goal box. While the region is checked, its goal arc is
-    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' This follows the same steps as J_goal_SelectedIndexChanged, for the A controls.
     ''' </summary>
     Private Sub A_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles A_goal.SelectedIndexChanged
         A_arc_Goal = Val(A_goal.Text)

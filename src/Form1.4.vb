@@ -196,8 +196,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Keeps M_arc_Goal in step with the goal box. While the region is checked, its goal arc is
-    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' This follows the same steps as J_goal_SelectedIndexChanged, for the M controls.
     ''' </summary>
     Private Sub M_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles M_goal.SelectedIndexChanged
         M_arc_Goal = Val(M_goal.Text)
@@ -382,8 +381,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Keeps E_arc_Goal in step with the goal box. While the region is checked, its goal arc is
-    ''' 10 * (goal + 2), so goal 2 gives 40.
+    ''' This follows the same steps as J_goal_SelectedIndexChanged, for the E controls.
     ''' </summary>
     Private Sub E_goal_SelectedIndexChanged(sender As Object, e As EventArgs) Handles E_goal.SelectedIndexChanged
         E_arc_Goal = Val(E_goal.Text)
