@@ -60,30 +60,13 @@ Partial Public Class Form1
     ''' each upgrade adds 10 arc. The plan stops at the upgrade that reaches the target.
     ''' </summary>
     Private Sub btn_ag_Click(sender As Object, e As EventArgs) Handles btn_ag.Click
-        J_arc_L = CInt(J_level.Text)
-        J_arc_G = Val(J_grow.Text)
-        J_arc_T = Val(J_take.Text)
-        C_arc_L = CInt(C_level.Text)
-        C_arc_G = Val(C_grow.Text)
-        C_arc_T = Val(C_take.Text)
-        L_arc_L = CInt(L_level.Text)
-        L_arc_G = Val(L_grow.Text)
-        L_arc_T = Val(L_take.Text)
-        A_arc_L = CInt(A_level.Text)
-        A_arc_G = Val(A_grow.Text)
-        A_arc_T = Val(A_take.Text)
-        M_arc_L = CInt(M_level.Text)
-        M_arc_G = Val(M_grow.Text)
-        M_arc_T = Val(M_take.Text)
-        E_arc_L = CInt(E_level.Text)
-        E_arc_G = Val(E_grow.Text)
-        E_arc_T = Val(E_take.Text)
         arc_goal = Val(txt_ag.Text)
 
         Dim chk() As Boolean = {chkJ.Checked, chkc.Checked, chkl.Checked, chka.Checked, chkm.Checked, chke.Checked}
-        Dim lv() As Integer = {J_arc_L, C_arc_L, L_arc_L, A_arc_L, M_arc_L, E_arc_L}
-        Dim gr() As Integer = {J_arc_G, C_arc_G, L_arc_G, A_arc_G, M_arc_G, E_arc_G}
-        Dim ts() As Integer = {J_arc_T, C_arc_T, L_arc_T, A_arc_T, M_arc_T, E_arc_T}
+        ' Level, growth and daily gain are read from the boxes, as mb_Click reads them.
+        Dim lv() As Integer = {CInt(J_level.Text), CInt(C_level.Text), CInt(L_level.Text), CInt(A_level.Text), CInt(M_level.Text), CInt(E_level.Text)}
+        Dim gr() As Integer = {Val(J_grow.Text), Val(C_grow.Text), Val(L_grow.Text), Val(A_grow.Text), Val(M_grow.Text), Val(E_grow.Text)}
+        Dim ts() As Integer = {Val(J_take.Text), Val(C_take.Text), Val(L_take.Text), Val(A_take.Text), Val(M_take.Text), Val(E_take.Text)}
         Dim names() As String = {"소멸의 여로", "츄츄 아일랜드", "꿈의 도시 레헬른", "신비의 숲 아르카나", "기억의 늪 모라스", "태초의 바다 에스페라"}
         Dim shortNames() As String = {"여로", "츄츄", "레헬른", "아르카나", "모라스", "에스페라"}
         Dim cost(5) As Long
