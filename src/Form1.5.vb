@@ -72,6 +72,7 @@ Partial Public Class Form1
         Dim cost(5) As Long
         Dim detail(5) As String
         Dim tmm As Long
+        Dim upgrade As String
         Dim arc As Integer = arc_total
         Dim arcMax As Integer = 0
 
@@ -107,8 +108,9 @@ Partial Public Class Form1
                         Else
                             tmm = 12440000 + 6600000 * lv(i)
                         End If
-                        detail(i) = detail(i) & "   " & arc_day & " 일째 " & lv(i) + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-                        total_detail = total_detail & "   " & arc_day & " 일째 " & names(i) & " " & lv(i) + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+                        upgrade = lv(i) + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+                        detail(i) = detail(i) & "   " & arc_day & " 일째 " & upgrade
+                        total_detail = total_detail & "   " & arc_day & " 일째 " & names(i) & " " & upgrade
                         cost(i) += tmm
                         gr(i) -= lv(i) * lv(i) + 11
                         lv(i) += 1
@@ -126,12 +128,15 @@ Partial Public Class Form1
         arc_mm = cost(4)
         arc_em = cost(5)
         arc_tm = arc_jm + arc_cm + arc_lm + arc_am + arc_mm + arc_em
-        jtd = detail(0) & "   총 강화비용 : " & String.Format("{0:#,0}", arc_jm) & "메소" & Chr(13) & Chr(10)
-        ctd = detail(1) & "   총 강화비용 : " & String.Format("{0:#,0}", arc_cm) & "메소" & Chr(13) & Chr(10)
-        ltd = detail(2) & "   총 강화비용 : " & String.Format("{0:#,0}", arc_lm) & "메소" & Chr(13) & Chr(10)
-        atd = detail(3) & "   총 강화비용 : " & String.Format("{0:#,0}", arc_am) & "메소" & Chr(13) & Chr(10)
-        mtd = detail(4) & "   총 강화비용 : " & String.Format("{0:#,0}", arc_mm) & "메소" & Chr(13) & Chr(10)
-        etd = detail(5) & "   총 강화비용 : " & String.Format("{0:#,0}", arc_em) & "메소" & Chr(13) & Chr(10)
+        For i = 0 To 5
+            detail(i) = detail(i) & "   총 강화비용 : " & String.Format("{0:#,0}", cost(i)) & "메소" & Chr(13) & Chr(10)
+        Next
+        jtd = detail(0)
+        ctd = detail(1)
+        ltd = detail(2)
+        atd = detail(3)
+        mtd = detail(4)
+        etd = detail(5)
         total_detail = total_detail & "   총 강화비용 : " & String.Format("{0:#,0}", arc_tm) & "메소" & Chr(13) & Chr(10)
         lbl_ag.Text = "목표 아케인포스까지 " & arc_day & " 일 남았습니다." & vbCrLf & "총 강화비용 : " & String.Format("{0:#,0}", arc_tm) & " 메소"
 
