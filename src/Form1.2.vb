@@ -144,7 +144,7 @@ Partial Public Class Form1
     ''' Includes or excludes this region. It toggles the region's inputs, adds or removes its arc
     ''' from both totals, and adds or removes its cost from the currency total.
     ''' </summary>
-    Private Sub chkJ_CheckedChanged(sender As Object, e As EventArgs) Handles chkJ.CheckedChanged
+    Private Sub chkJ_CheckedChanged(sender As Object, e As EventArgs) Handles chkJ.CheckedChanged, chkJ.Click
         If chkJ.Checked = True Then
             J_level.Enabled = True
             J_grow.Enabled = True

@@ -47,6 +47,12 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub txt_ag_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_ag.KeyPress
+        If Char.IsDigit(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
+            e.Handled = True
+        End If
+    End Sub
+
     ''' <summary>
     ''' Plans the days and cost to reach the target arc with the checked regions. Day by day from
     ''' today (day 1), every checked region below level 20 gains its daily amount, in the order J, C,

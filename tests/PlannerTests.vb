@@ -77,6 +77,17 @@ Public Class PlannerTests
     End Sub
 
     <Fact>
+    Public Sub Target_box_takes_digits_only()
+        Dim letter As New KeyPressEventArgs("a"c)
+        Dim digit As New KeyPressEventArgs("7"c)
+        Dim press = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+        press.Invoke(Form.txt_ag, {letter})
+        press.Invoke(Form.txt_ag, {digit})
+        Assert.True(letter.Handled)
+        Assert.False(digit.Handled)
+    End Sub
+
+    <Fact>
     Public Sub All_reset_clears_the_plan()
         Prepare()
         Plan("80")
