@@ -47,7 +47,7 @@ Partial Public Class Form1
         J_arc_G = Val(J_grow.Text)
 
         ' Level 20 is the cap. With nothing left to grow, the goal is pinned to 20, the inputs are
-        ' locked and cost and time are zeroed.
+        ' locked, cost and time are zeroed and the finish date is cleared.
         If J_arc_L = 20 Then
             lbl_jgrow.Text = "MAX"
             J_goal.Enabled = False
@@ -57,6 +57,7 @@ Partial Public Class Form1
             lbl_jgrow.Text = "MAX"
             lbl_jmeso.Text = "0 메소"
             lbl_jtime.Text = "0 일"
+            lbl_jday.Text = "XXXX년 XX월 XX일"
             J_grow.Enabled = False
             J_take.Enabled = False
         Else
@@ -80,8 +81,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Daily growth must be at most 14. A larger value is replaced with the last accepted one kept
-    ''' in Jts.
+    ''' Daily growth must be 0 to 14. A larger or negative value is replaced with the last accepted
+    ''' one kept in Jts.
     ''' </summary>
     Private Sub J_Take_TextChanged(sender As Object, e As EventArgs) Handles J_take.TextChanged
         J_arc_T = Val(J_take.Text)
@@ -90,7 +91,7 @@ Partial Public Class Form1
         If Len(J_take.Text) = 0 Then
             J_take.Text = 0
         End If
-        If J_arc_T > 14 Then
+        If J_arc_T > 14 Or J_arc_T < 0 Then
             MsgBox("1~14 사이의 숫자를 입력해주세요.", Buttons:=MsgBoxStyle.OkOnly, Title:="아케인 심볼 계산기")
             J_take.Text = Jts
         Else
@@ -106,7 +107,8 @@ Partial Public Class Form1
         J_arc_G = 1
         J_arc_L = 1
         jm = 0
-        tm = jm + cm + lm + am + mm + em
+        ' jc .. ec are 1 for a checked region and 0 otherwise, so only checked regions count.
+        tm = jm * jc + cm * cc + lm * lc + am * ac + mm * mc + em * ec
         ' "###,###" turns 0 into an empty string, so zero gets its own text.
         If tm = 0 Then
             total_m.Text = "0 메소"
@@ -478,7 +480,7 @@ Partial Public Class Form1
         C_arc_G = 1
         C_arc_L = 1
         cm = 0
-        tm = jm + cm + lm + am + mm + em
+        tm = jm * jc + cm * cc + lm * lc + am * ac + mm * mc + em * ec
         If tm = 0 Then
             total_m.Text = "0 메소"
         Else
@@ -511,7 +513,7 @@ Partial Public Class Form1
         L_arc_G = 1
         L_arc_L = 1
         lm = 0
-        tm = jm + cm + lm + am + mm + em
+        tm = jm * jc + cm * cc + lm * lc + am * ac + mm * mc + em * ec
         If tm = 0 Then
             total_m.Text = "0 메소"
         Else
@@ -544,7 +546,7 @@ Partial Public Class Form1
         A_arc_G = 1
         A_arc_L = 1
         am = 0
-        tm = jm + cm + lm + am + mm + em
+        tm = jm * jc + cm * cc + lm * lc + am * ac + mm * mc + em * ec
         If tm = 0 Then
             total_m.Text = "0 메소"
         Else
@@ -576,7 +578,7 @@ Partial Public Class Form1
         M_arc_G = 1
         M_arc_L = 1
         mm = 0
-        tm = jm + cm + lm + am + mm + em
+        tm = jm * jc + cm * cc + lm * lc + am * ac + mm * mc + em * ec
         If tm = 0 Then
             total_m.Text = "0 메소"
         Else

@@ -9,9 +9,10 @@ Partial Public Class Form1
         '에테르넬 리셋 버튼
         E_arc_G = 1 'text
         E_arc_L = 1 'text
-        ' The cost is cleared before the total is rebuilt, so this region adds nothing to it.
+        ' The cost is cleared before the total is rebuilt, so this region adds nothing to it, and
+        ' jc .. ec (1 only while checked) leave out the unchecked regions.
         em = 0 'label
-        tm = jm + cm + lm + am + mm + em 'label
+        tm = jm * jc + cm * cc + lm * lc + am * ac + mm * mc + em * ec 'label
         ' The "###,###" format turns zero into an empty string, so zero needs its own branch to
         ' still show "0 메소".
         If tm = 0 Then
@@ -110,8 +111,8 @@ Partial Public Class Form1
         If Len(C_take.Text) = 0 Then
             C_take.Text = 0
         End If
-        ' Counts above 19 are refused and the last accepted count Cts is put back.
-        If C_arc_T > 19 Then
+        ' Counts above 19 or below 0 are refused and the last accepted count Cts is put back.
+        If C_arc_T > 19 Or C_arc_T < 0 Then
             MsgBox("1~19 사이의 숫자를 입력해주세요.", vbOKOnly, "아케인 심볼 계산기")
             C_take.Text = Cts
         Else
@@ -170,6 +171,7 @@ Partial Public Class Form1
             lbl_cgrow.Text = "MAX"
             lbl_cmeso.Text = "0 메소"
             lbl_ctime.Text = "0 일"
+            lbl_cday.Text = "XXXX년 XX월 XX일"
             C_grow.Enabled = False
             C_take.Enabled = False
 
@@ -443,6 +445,7 @@ Partial Public Class Form1
             lbl_lgrow.Text = "MAX"
             lbl_lmeso.Text = "0 메소"
             lbl_ltime.Text = "0 일"
+            lbl_lday.Text = "XXXX년 XX월 XX일"
             L_grow.Enabled = False
             L_take.Enabled = False
         Else
@@ -494,7 +497,7 @@ Partial Public Class Form1
         End If
 
         ' Here the cap is 22, not 19.
-        If L_arc_T > 22 Then
+        If L_arc_T > 22 Or L_arc_T < 0 Then
             MsgBox("1~22 사이의 숫자를 입력해주세요.", vbOKOnly, "아케인 심볼 계산기")
             L_take.Text = Lts
         Else
@@ -646,6 +649,7 @@ Partial Public Class Form1
             lbl_agrow.Text = "MAX"
             lbl_ameso.Text = "0 메소"
             lbl_atime.Text = "0 일"
+            lbl_aday.Text = "XXXX년 XX월 XX일"
             A_grow.Enabled = False
             A_take.Enabled = False
         Else

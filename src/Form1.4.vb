@@ -32,13 +32,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A daily gain above 18 is refused and the last accepted value in Ats is restored.
+    ''' A daily gain above 18 or below 0 is refused and the last accepted value in Ats is restored.
     ''' </summary>
     Private Sub A_take_TextChanged(sender As Object, e As EventArgs) Handles A_take.TextChanged
         A_arc_T = Val(A_take.Text)
 
         If Len(A_take.Text) = 0 Then A_take.Text = 0
-        If A_arc_T > 18 Then
+        If A_arc_T > 18 Or A_arc_T < 0 Then
             MsgBox("1~18 사이의 숫자를 입력해주세요.", , "아케인 심볼 계산기")
             A_take.Text = Ats
         Else
@@ -185,6 +185,7 @@ Partial Public Class Form1
             lbl_mgrow.Text = "MAX"
             lbl_mmeso.Text = "0 메소"
             lbl_mtime.Text = "0 일"
+            lbl_mday.Text = "XXXX년 XX월 XX일"
             M_grow.Enabled = False
             M_take.Enabled = False
 
@@ -229,13 +230,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A daily gain above 8 is refused and the last accepted value in Mts is restored.
+    ''' A daily gain above 8 or below 0 is refused and the last accepted value in Mts is restored.
     ''' </summary>
     Private Sub M_take_TextChanged(sender As Object, e As EventArgs) Handles M_take.TextChanged
         M_arc_T = Val(M_take.Text)
 
         If Len(M_take.Text) = 0 Then M_take.Text = 0
-        If M_arc_T > 8 Then
+        If M_arc_T > 8 Or M_arc_T < 0 Then
             MsgBox("1~8 사이의 숫자를 입력해주세요.", , "아케인 심볼 계산기")
             M_take.Text = Mts
         Else
@@ -370,6 +371,7 @@ Partial Public Class Form1
             lbl_egrow.Text = "MAX"
             lbl_emeso.Text = "0 메소"
             lbl_etime.Text = "0 일"
+            lbl_eday.Text = "XXXX년 XX월 XX일"
             E_grow.Enabled = False
             E_take.Enabled = False
         Else
@@ -414,13 +416,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A daily gain above 8 is refused and the last accepted value in Ets is restored.
+    ''' A daily gain above 8 or below 0 is refused and the last accepted value in Ets is restored.
     ''' </summary>
     Private Sub E_take_TextChanged(sender As Object, e As EventArgs) Handles E_take.TextChanged
         E_arc_T = Val(E_take.Text)
 
         If Len(E_take.Text) = 0 Then E_take.Text = 0
-        If E_arc_T > 8 Then
+        If E_arc_T > 8 Or E_arc_T < 0 Then
             MsgBox("1~8 사이의 숫자를 입력해주세요.", , "아케인 심볼 계산기")
             E_take.Text = Ets
         Else
@@ -566,6 +568,13 @@ Partial Public Class Form1
         mrd = 0
         erd = 0
 
+        ' The costs go with the total, so ticking a symbol again adds none of the old ones back.
+        jm = 0
+        cm = 0
+        lm = 0
+        am = 0
+        mm = 0
+        em = 0
         tm = 0
         total_m.Text = "0 메소"
 

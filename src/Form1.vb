@@ -168,15 +168,6 @@ Partial Public Class Form1
         E_arc_T = Val(E_take.Text)
         E_arc_Goal = CInt(E_goal.Text)
 
-        ' Totals restart at zero on every click, so repeated clicks do not pile up. Only regions
-        ' computed in this click add to the total.
-        jm = 0
-        cm = 0
-        lm = 0
-        am = 0
-        mm = 0
-        em = 0
-        tm = 0
         ' This check runs for all six regions, checked or not, so any zero growth blocks the whole
         ' calculation. Val turns non-numeric text into 0, so bad text is caught here too.
         If J_arc_G = 0 Then
@@ -229,18 +220,33 @@ Partial Public Class Form1
             ' count.
             If chkJ.Checked And (J_arc_T <= 0 And J_arc_L < 20) Then
                 MsgBox("여로 심볼의 1일 획득량을 정확히 입력해주세요.", , "아케인포스 계산기")
+                Exit Sub
             ElseIf chkc.Checked And (C_arc_T <= 0 And C_arc_L < 20) Then
                 MsgBox("츄츄 심볼의 1일 획득량을 정확히 입력해주세요.", , "아케인포스 계산기")
+                Exit Sub
             ElseIf chkl.Checked And (L_arc_T <= 0 And L_arc_L < 20) Then
                 MsgBox("레헬른 심볼의 1일 획득량을 정확히 입력해주세요.", , "아케인포스 계산기")
+                Exit Sub
             ElseIf chka.Checked And (A_arc_T <= 0 And A_arc_L < 20) Then
                 MsgBox("아르카나 심볼의 1일 획득량을 정확히 입력해주세요.", , "아케인포스 계산기")
+                Exit Sub
             ElseIf chkm.Checked And (M_arc_T <= 0 And M_arc_L < 20) Then
                 MsgBox("모라스 심볼의 1일 획득량을 정확히 입력해주세요.", , "아케인포스 계산기")
+                Exit Sub
             ElseIf chke.Checked And (E_arc_T <= 0 And E_arc_L < 20) Then
                 MsgBox("에스페라 심볼의 1일 획득량을 정확히 입력해주세요.", , "아케인포스 계산기")
+                Exit Sub
             Else
-
+                ' Totals restart at zero on every click that gets this far, so repeated clicks do
+                ' not pile up and a refused click keeps the last result. Only regions computed in
+                ' this click add to the total.
+                jm = 0
+                cm = 0
+                lm = 0
+                am = 0
+                mm = 0
+                em = 0
+                tm = 0
 
                 If chkJ.Checked And J_arc_L < 20 Then
                     ja = J_arc_L
@@ -389,28 +395,29 @@ Partial Public Class Form1
                 total_m.Text = tm.ToString("###,###") & " 메소"
             End If
 
-            If chkJ.Checked Then
+            ' A region at level 20 was skipped above and has no day count, so it gets no date.
+            If chkJ.Checked And J_arc_L < 20 Then
                 ' The current day counts as day one, so 26 days of gain end 25 days after nDate.
                 jDate = DateAdd("d", Math.Ceiling(CDec(jday - 1)), nDate)
                 lbl_jday.Text = jDate.ToString("yyyy년 MM월 dd일")
             End If
-            If chkc.Checked Then
+            If chkc.Checked And C_arc_L < 20 Then
                 c_Date = DateAdd("d", Math.Ceiling(CDec(cday - 1)), nDate)
                 lbl_cday.Text = c_Date.ToString("yyyy년 MM월 dd일")
             End If
-            If chkl.Checked Then
+            If chkl.Checked And L_arc_L < 20 Then
                 lDate = DateAdd("d", Math.Ceiling(CDec(lday - 1)), nDate)
                 lbl_lday.Text = lDate.ToString("yyyy년 MM월 dd일")
             End If
-            If chka.Checked Then
+            If chka.Checked And A_arc_L < 20 Then
                 aDate = DateAdd("d", Math.Ceiling(CDec(aday - 1)), nDate)
                 lbl_aday.Text = aDate.ToString("yyyy년 MM월 dd일")
             End If
-            If chkm.Checked Then
+            If chkm.Checked And M_arc_L < 20 Then
                 mDate = DateAdd("d", Math.Ceiling(CDec(mday - 1)), nDate)
                 lbl_mday.Text = mDate.ToString("yyyy년 MM월 dd일")
             End If
-            If chke.Checked Then
+            If chke.Checked And E_arc_L < 20 Then
                 eDate = DateAdd("d", Math.Ceiling(CDec(eday - 1)), nDate)
                 lbl_eday.Text = eDate.ToString("yyyy년 MM월 dd일")
             End If

@@ -54,6 +54,9 @@ Public Class RegionTests
         Assert.Equal("1", Form.C_level.Text)
         Assert.Equal("60 arc", Form.arc_now.Text)
         Assert.False(Form.C_detail.Enabled)
+        ' Ticking a region again after 전체 초기화 brings back none of its old cost.
+        Check(Form.chkc, Form.chkc)
+        Assert.Equal("0 메소", Form.total_m.Text)
     End Sub
 
     <Fact>
@@ -71,6 +74,11 @@ Public Class RegionTests
         Assert.False(Form.L_take.Enabled)
         Assert.Equal("85,660,000 메소", Form.total_m.Text)
         Assert.Equal("150 arc", Form.arc_now.Text)
+        ' A region's 초기화 keeps the unticked 레헬른's cost out of the total.
+        Form.J_reset.PerformClick()
+        Assert.Equal("76,160,000 메소", Form.total_m.Text)
+        Form.E_reset.PerformClick()
+        Assert.Equal("57,120,000 메소", Form.total_m.Text)
         Click(Form.chkl)
         Assert.True(Form.chk_all.Checked)
 
@@ -106,13 +114,21 @@ Public Class RegionTests
         Assert.Equal("아케인 심볼 계산기|1~19 사이의 숫자를 입력해주세요.", Answer(Sub() Form.C_take.Text = "20"))
         Assert.Equal("7", Form.C_take.Text)
         Assert.Null(Answer(Sub() Form.C_take.Text = "19"))
+        ' A pasted negative gain is refused too: the detail's day loop would never reach the goal.
+        Assert.Equal("아케인 심볼 계산기|1~14 사이의 숫자를 입력해주세요.", Answer(Sub() Form.J_take.Text = "-3"))
+        Assert.Equal("1", Form.J_take.Text)
     End Sub
 
     <Fact>
     Public Sub Level_twenty_shows_max_and_locks_the_inputs()
         Check(Form.chkJ)
+        Form.dtp.Value = New Date(2026, 1, 1)
+        Form.mb.PerformClick()
         Form.J_level.Text = "20"
         Assert.Equal("MAX", Form.lbl_jgrow.Text)
+        Assert.Equal("XXXX년 XX월 XX일", Form.lbl_jday.Text)
+        Form.mb.PerformClick()
+        Assert.Equal("XXXX년 XX월 XX일", Form.lbl_jday.Text)
         Assert.Equal("20", Form.J_goal.Text)
         Assert.False(Form.J_goal.Enabled)
         Assert.False(Form.J_grow.Enabled)
@@ -135,6 +151,14 @@ Public Class RegionTests
         Assert.Equal("아케인포스 계산기|여로 심볼의 1일 획득량을 정확히 입력해주세요.", Answer(Sub() Form.mb.PerformClick()))
         Assert.Equal("0 메소", Form.lbl_cmeso.Text)
         Assert.Equal("0 메소", Form.total_m.Text)
+
+        ' A refused click keeps the last result, also when a region is ticked again afterwards.
+        Form.J_take.Text = "1"
+        Form.mb.PerformClick()
+        Form.E_grow.Text = "0"
+        Answer(Sub() Form.mb.PerformClick())
+        Check(Form.chkc, Form.chkc)
+        Assert.Equal("35,140,000 메소", Form.total_m.Text)
     End Sub
 
     <Fact>
