@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Recomputes level, growth and arc for this region. A level L symbol needs L*L+11 growth to
     ''' level up: 12 at level 1, 372 at level 19.
     ''' </summary>
-    Private Sub J_Level_SelectedIndexChanged(sender As Object, e As EventArgs) Handles J_level.SelectedIndexChanged
+    Private Sub J_level_SelectedIndexChanged(sender As Object, e As EventArgs) Handles J_level.SelectedIndexChanged
         J_arc_L = Val(J_level.Text)
         J_arc_G = Val(J_grow.Text)
         ' Only a checked region counts. An unchecked one keeps J_arc at 0, as set in
@@ -84,7 +84,7 @@ Partial Public Class Form1
     ''' Daily growth must be 0 to 14. A larger or negative value is replaced with the last accepted
     ''' one kept in Jts.
     ''' </summary>
-    Private Sub J_Take_TextChanged(sender As Object, e As EventArgs) Handles J_take.TextChanged
+    Private Sub J_take_TextChanged(sender As Object, e As EventArgs) Handles J_take.TextChanged
         J_arc_T = Val(J_take.Text)
         ' Empty text reads as 0 and is written back as "0", which raises this event again with
         ' that text.
@@ -103,7 +103,7 @@ Partial Public Class Form1
     ''' Returns this region to level 1, growth 1 and goal 2, and clears its computed result. Setting
     ''' jrd to 0 keeps the detail button off.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles J_reset.Click
+    Private Sub J_reset_Click(sender As Object, e As EventArgs) Handles J_reset.Click
         J_arc_G = 1
         J_arc_L = 1
         jm = 0
@@ -286,14 +286,14 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub J_detail_Click(sender As Object, e As EventArgs) Handles J_detail.Click
         Dim lv, gr, goal, ts As Integer
-        Dim xxx As Integer
+        Dim upgrades As Integer
         Dim tmm As Integer
         Dim day As Integer
         lv = J_arc_L
         gr = J_arc_G
         goal = J_arc_Goal
         ts = J_arc_T
-        xxx = goal - lv
+        upgrades = goal - lv
         ' Returns before the loop because with zero daily growth the Do Until below would never
         ' end.
         If J_arc_T = 0 Then
@@ -301,9 +301,9 @@ Partial Public Class Form1
             Exit Sub
         End If
         jdetail = "-소멸의 여로" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-        ' xxx is goal minus level. When the goal is not above the level, the loop runs zero times
-        ' and only the header and total are shown.
-        For repe = 1 To xxx
+        ' upgrades is goal minus level. When the goal is not above the level, the loop runs zero
+        ' times and only the header and total are shown.
+        For repe = 1 To upgrades
             ' Example: level 1, growth 1, 5 per day. Level 1 needs 12, reached on day 3 with 16,
             ' and 4 carries over. Level 2 needs 15, reached on day 6.
             Do Until lv * lv + 11 <= gr
@@ -326,22 +326,22 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same schedule as J_detail_Click. Only the header and the cost formula differ.
     ''' </summary>
-    Private Sub C_detail_Click_1(sender As Object, e As EventArgs) Handles C_detail.Click
+    Private Sub C_detail_Click(sender As Object, e As EventArgs) Handles C_detail.Click
         Dim lv, gr, goal, ts As Integer
-        Dim xxx As Integer
+        Dim upgrades As Integer
         Dim tmm As Integer
         Dim day As Integer
         lv = C_arc_L
         gr = C_arc_G
         goal = C_arc_Goal
         ts = C_arc_T
-        xxx = goal - lv
+        upgrades = goal - lv
         If C_arc_T = 0 Then
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
         cdetail = "-츄츄 아일랜드" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-        For repe = 1 To xxx
+        For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
@@ -359,20 +359,20 @@ Partial Public Class Form1
 
     Private Sub L_detail_Click(sender As Object, e As EventArgs) Handles L_detail.Click
         Dim lv, gr, goal, ts As Integer
-        Dim xxx As Integer
+        Dim upgrades As Integer
         Dim tmm As Integer
         Dim day As Integer
         lv = L_arc_L
         gr = L_arc_G
         goal = L_arc_Goal
         ts = L_arc_T
-        xxx = goal - lv
+        upgrades = goal - lv
         If L_arc_T = 0 Then
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
         ldetail = "-꿈의 도시 레헬른" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-        For repe = 1 To xxx
+        For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
@@ -388,20 +388,20 @@ Partial Public Class Form1
 
     Private Sub A_detail_Click(sender As Object, e As EventArgs) Handles A_detail.Click
         Dim lv, gr, goal, ts As Integer
-        Dim xxx As Integer
+        Dim upgrades As Integer
         Dim tmm As Integer
         Dim day As Integer
         lv = A_arc_L
         gr = A_arc_G
         goal = A_arc_Goal
         ts = A_arc_T
-        xxx = goal - lv
+        upgrades = goal - lv
         If A_arc_T = 0 Then
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
         adetail = "-신비의 숲 아르카나" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-        For repe = 1 To xxx
+        For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
@@ -417,20 +417,20 @@ Partial Public Class Form1
 
     Private Sub M_detail_Click(sender As Object, e As EventArgs) Handles M_detail.Click
         Dim lv, gr, goal, ts As Integer
-        Dim xxx As Integer
+        Dim upgrades As Integer
         Dim tmm As Integer
         Dim day As Integer
         lv = M_arc_L
         gr = M_arc_G
         goal = M_arc_Goal
         ts = M_arc_T
-        xxx = goal - lv
+        upgrades = goal - lv
         If M_arc_T = 0 Then
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
         mdetail = "-기억의 늪 모라스" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-        For repe = 1 To xxx
+        For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
@@ -446,20 +446,20 @@ Partial Public Class Form1
 
     Private Sub E_detail_Click(sender As Object, e As EventArgs) Handles E_detail.Click
         Dim lv, gr, goal, ts As Integer
-        Dim xxx As Integer
+        Dim upgrades As Integer
         Dim tmm As Integer
         Dim day As Integer
         lv = E_arc_L
         gr = E_arc_G
         goal = E_arc_Goal
         ts = E_arc_T
-        xxx = goal - lv
+        upgrades = goal - lv
         If E_arc_T = 0 Then
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
         edetail = "-태초의 바다 에스페라" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
-        For repe = 1 To xxx
+        For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1

@@ -424,7 +424,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub J_Grow_KeyPress(sender As Object, e As KeyPressEventArgs) Handles J_grow.KeyPress
+    Private Sub J_grow_KeyPress(sender As Object, e As KeyPressEventArgs) Handles J_grow.KeyPress
         ' Only digits and control keys such as Backspace get through, so no sign or decimal point
         ' can be typed.
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
@@ -432,13 +432,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub J_Take_KeyPress(sender As Object, e As KeyPressEventArgs) Handles J_take.KeyPress
+    Private Sub J_take_KeyPress(sender As Object, e As KeyPressEventArgs) Handles J_take.KeyPress
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub J_Grow_TextChanged(sender As Object, e As EventArgs) Handles J_grow.TextChanged
+    Private Sub J_grow_TextChanged(sender As Object, e As EventArgs) Handles J_grow.TextChanged
         J_arc_L = Val(J_level.Text)
         J_arc_G = Val(J_grow.Text)
         ' An emptied box becomes 0 so that later arithmetic and the label have a number.
