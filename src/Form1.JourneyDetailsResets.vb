@@ -300,7 +300,7 @@ Partial Public Class Form1
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
-        jdetail = "-소멸의 여로" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+        jdetail = "-소멸의 여로" & vbCrLf & vbCrLf
         ' upgrades is goal minus level. When the goal is not above the level, the loop runs zero
         ' times and only the header and total are shown.
         For repe = 1 To upgrades
@@ -313,13 +313,13 @@ Partial Public Class Form1
             ' Cost of going from lv to lv+1, e.g. 9,500,000 from level 1. At level 19 it is
             ' 137,840,000, well inside Integer.
             tmm = 2370000 + 7130000 * lv
-            jdetail = jdetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            jdetail = jdetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
             gr = gr - (lv * lv + 11)
             lv = lv + 1
         Next repe
         ' The total reports jm as already held in the field, not a sum of the tmm values listed
         ' above.
-        jdetail = jdetail & "   총 강화비용 : " & jm.ToString("###,###") & "메소" & Chr(13) & Chr(10)
+        jdetail = jdetail & "   총 강화비용 : " & jm.ToString("###,###") & "메소" & vbCrLf
         MsgBox(jdetail, Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class Form1
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
-        cdetail = "-츄츄 아일랜드" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+        cdetail = "-츄츄 아일랜드" & vbCrLf & vbCrLf
         For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
@@ -349,11 +349,11 @@ Partial Public Class Form1
             ' Example: 19,040,000 from level 1 to 2. The L, A, M and E handlers use the same
             ' formula.
             tmm = 12440000 + 6600000 * lv
-            cdetail = cdetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            cdetail = cdetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
             gr = gr - (lv * lv + 11)
             lv = lv + 1
         Next repe
-        cdetail = cdetail & "   총 강화비용 : " & cm.ToString("###,###") & "메소" & Chr(13) & Chr(10)
+        cdetail = cdetail & "   총 강화비용 : " & cm.ToString("###,###") & "메소" & vbCrLf
         MsgBox(cdetail, Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
     End Sub
 
@@ -371,18 +371,18 @@ Partial Public Class Form1
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
-        ldetail = "-꿈의 도시 레헬른" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+        ldetail = "-꿈의 도시 레헬른" & vbCrLf & vbCrLf
         For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
             Loop
             tmm = 12440000 + 6600000 * lv
-            ldetail = ldetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            ldetail = ldetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
             gr = gr - (lv * lv + 11)
             lv = lv + 1
         Next repe
-        ldetail = ldetail & "   총 강화비용 : " & lm.ToString("###,###") & "메소" & Chr(13) & Chr(10)
+        ldetail = ldetail & "   총 강화비용 : " & lm.ToString("###,###") & "메소" & vbCrLf
         MsgBox(ldetail, Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
     End Sub
 
@@ -400,18 +400,18 @@ Partial Public Class Form1
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
-        adetail = "-신비의 숲 아르카나" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+        adetail = "-신비의 숲 아르카나" & vbCrLf & vbCrLf
         For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
             Loop
             tmm = 12440000 + 6600000 * lv
-            adetail = adetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            adetail = adetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
             gr = gr - (lv * lv + 11)
             lv = lv + 1
         Next repe
-        adetail = adetail & "   총 강화비용 : " & am.ToString("###,###") & "메소" & Chr(13) & Chr(10)
+        adetail = adetail & "   총 강화비용 : " & am.ToString("###,###") & "메소" & vbCrLf
         MsgBox(adetail, Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
     End Sub
 
@@ -429,18 +429,18 @@ Partial Public Class Form1
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
-        mdetail = "-기억의 늪 모라스" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+        mdetail = "-기억의 늪 모라스" & vbCrLf & vbCrLf
         For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
             Loop
             tmm = 12440000 + 6600000 * lv
-            mdetail = mdetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            mdetail = mdetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
             gr = gr - (lv * lv + 11)
             lv = lv + 1
         Next repe
-        mdetail = mdetail & "   총 강화비용 : " & mm.ToString("###,###") & "메소" & Chr(13) & Chr(10)
+        mdetail = mdetail & "   총 강화비용 : " & mm.ToString("###,###") & "메소" & vbCrLf
         MsgBox(mdetail, Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
     End Sub
 
@@ -458,18 +458,18 @@ Partial Public Class Form1
             MsgBox("   ", Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
             Exit Sub
         End If
-        edetail = "-태초의 바다 에스페라" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+        edetail = "-태초의 바다 에스페라" & vbCrLf & vbCrLf
         For repe = 1 To upgrades
             Do Until lv * lv + 11 <= gr
                 gr = gr + ts
                 day = day + 1
             Loop
             tmm = 12440000 + 6600000 * lv
-            edetail = edetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            edetail = edetail & "   " & day & " 일째 " & lv + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
             gr = gr - (lv * lv + 11)
             lv = lv + 1
         Next repe
-        edetail = edetail & "   총 강화비용 : " & em.ToString("###,###") & "메소" & Chr(13) & Chr(10)
+        edetail = edetail & "   총 강화비용 : " & em.ToString("###,###") & "메소" & vbCrLf
         MsgBox(edetail, Buttons:=MsgBoxStyle.OkOnly, Title:="자세히")
     End Sub
 

@@ -94,7 +94,7 @@ Partial Public Class Form1
         arc_day = 0
         total_detail = ""
         For i = 0 To 5
-            detail(i) = "-" & names(i) & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+            detail(i) = "-" & names(i) & vbCrLf & vbCrLf
         Next
         Do While arc < arc_goal
             arc_day += 1
@@ -108,7 +108,7 @@ Partial Public Class Form1
                         Else
                             tmm = 12440000 + 6600000 * lv(i)
                         End If
-                        upgrade = lv(i) + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+                        upgrade = lv(i) + 1 & " 레벨로 업그레이드. 강화비용 : " & tmm.ToString("###,###") & "메소" & vbCrLf & vbCrLf
                         detail(i) = detail(i) & "   " & arc_day & " 일째 " & upgrade
                         total_detail = total_detail & "   " & arc_day & " 일째 " & names(i) & " " & upgrade
                         cost(i) += tmm
@@ -129,7 +129,7 @@ Partial Public Class Form1
         arc_em = cost(5)
         arc_tm = arc_jm + arc_cm + arc_lm + arc_am + arc_mm + arc_em
         For i = 0 To 5
-            detail(i) = detail(i) & "   총 강화비용 : " & String.Format("{0:#,0}", cost(i)) & "메소" & Chr(13) & Chr(10)
+            detail(i) = detail(i) & "   총 강화비용 : " & String.Format("{0:#,0}", cost(i)) & "메소" & vbCrLf
         Next
         jtd = detail(0)
         ctd = detail(1)
@@ -137,7 +137,7 @@ Partial Public Class Form1
         atd = detail(3)
         mtd = detail(4)
         etd = detail(5)
-        total_detail = total_detail & "   총 강화비용 : " & String.Format("{0:#,0}", arc_tm) & "메소" & Chr(13) & Chr(10)
+        total_detail = total_detail & "   총 강화비용 : " & String.Format("{0:#,0}", arc_tm) & "메소" & vbCrLf
         lbl_ag.Text = "목표 아케인포스까지 " & arc_day & " 일 남았습니다." & vbCrLf & "총 강화비용 : " & String.Format("{0:#,0}", arc_tm) & " 메소"
 
         Dim growthLabels() As Label = {lbl_jac, lbl_cac, lbl_lac, lbl_aac, lbl_mac, lbl_eac}

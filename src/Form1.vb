@@ -12,7 +12,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         total_m.Text = "0 메소"
         dtp.Value = Now
-        txt_ag.Text = CStr(0)
+        txt_ag.Text = "0"
         ' Inputs start disabled and group captions greyed. Only the checkboxes keep the normal
         ' text colour.
         txt_ag.Enabled = False
@@ -275,7 +275,7 @@ Partial Public Class Form1
                     ja = J_arc_L
                     ' "{0:#,0}" still prints "0" for zero, unlike the total's format.
                     lbl_jmeso.Text = String.Format("{0:#,0}", jm) & " 메소"
-                    lbl_jtime.Text = Math.Ceiling(CDec(jday)) & " 일"
+                    lbl_jtime.Text = jday & " 일"
                     jrd = 1
                     J_detail.Enabled = True
                 End If
@@ -298,7 +298,7 @@ Partial Public Class Form1
                     End While
                     ca = C_arc_L
                     lbl_cmeso.Text = String.Format("{0:#,0}", cm) & " 메소"
-                    lbl_ctime.Text = Math.Ceiling(CDec(cday)) & " 일"
+                    lbl_ctime.Text = cday & " 일"
                     crd = 1
                     C_detail.Enabled = True
                 End If
@@ -319,7 +319,7 @@ Partial Public Class Form1
                     End While
                     la = L_arc_L
                     lbl_lmeso.Text = String.Format("{0:#,0}", lm) & " 메소"
-                    lbl_ltime.Text = Math.Ceiling(CDec(lday)) & " 일"
+                    lbl_ltime.Text = lday & " 일"
                     lrd = 1
                     L_detail.Enabled = True
                 End If
@@ -338,9 +338,9 @@ Partial Public Class Form1
                         am += 12440000 + 6600000 * aa
                         aa += 1
                     End While
-                    aa = L_arc_L
+                    aa = A_arc_L
                     lbl_ameso.Text = String.Format("{0:#,0}", am) & " 메소"
-                    lbl_atime.Text = Math.Ceiling(CDec(aday)) & " 일"
+                    lbl_atime.Text = aday & " 일"
                     ard = 1
                     A_detail.Enabled = True
                 End If
@@ -361,7 +361,7 @@ Partial Public Class Form1
                     End While
                     ma = M_arc_L
                     lbl_mmeso.Text = String.Format("{0:#,0}", mm) & " 메소"
-                    lbl_mtime.Text = Math.Ceiling(CDec(mday)) & " 일"
+                    lbl_mtime.Text = mday & " 일"
                     mrd = 1
                     M_detail.Enabled = True
                 End If
@@ -382,7 +382,7 @@ Partial Public Class Form1
                     End While
                     ea = E_arc_L
                     lbl_emeso.Text = String.Format("{0:#,0}", em) & " 메소"
-                    lbl_etime.Text = Math.Ceiling(CDec(eday)) & " 일"
+                    lbl_etime.Text = eday & " 일"
                     erd = 1
                     E_detail.Enabled = True
                 End If
@@ -398,27 +398,27 @@ Partial Public Class Form1
             ' A region at level 20 was skipped above and has no day count, so it gets no date.
             If chkJ.Checked And J_arc_L < 20 Then
                 ' The current day counts as day one, so 26 days of gain end 25 days after nDate.
-                jDate = DateAdd("d", Math.Ceiling(CDec(jday - 1)), nDate)
+                jDate = DateAdd("d", jday - 1, nDate)
                 lbl_jday.Text = jDate.ToString("yyyy년 MM월 dd일")
             End If
             If chkc.Checked And C_arc_L < 20 Then
-                c_Date = DateAdd("d", Math.Ceiling(CDec(cday - 1)), nDate)
+                c_Date = DateAdd("d", cday - 1, nDate)
                 lbl_cday.Text = c_Date.ToString("yyyy년 MM월 dd일")
             End If
             If chkl.Checked And L_arc_L < 20 Then
-                lDate = DateAdd("d", Math.Ceiling(CDec(lday - 1)), nDate)
+                lDate = DateAdd("d", lday - 1, nDate)
                 lbl_lday.Text = lDate.ToString("yyyy년 MM월 dd일")
             End If
             If chka.Checked And A_arc_L < 20 Then
-                aDate = DateAdd("d", Math.Ceiling(CDec(aday - 1)), nDate)
+                aDate = DateAdd("d", aday - 1, nDate)
                 lbl_aday.Text = aDate.ToString("yyyy년 MM월 dd일")
             End If
             If chkm.Checked And M_arc_L < 20 Then
-                mDate = DateAdd("d", Math.Ceiling(CDec(mday - 1)), nDate)
+                mDate = DateAdd("d", mday - 1, nDate)
                 lbl_mday.Text = mDate.ToString("yyyy년 MM월 dd일")
             End If
             If chke.Checked And E_arc_L < 20 Then
-                eDate = DateAdd("d", Math.Ceiling(CDec(eday - 1)), nDate)
+                eDate = DateAdd("d", eday - 1, nDate)
                 lbl_eday.Text = eDate.ToString("yyyy년 MM월 dd일")
             End If
         End If
@@ -443,7 +443,7 @@ Partial Public Class Form1
         J_arc_G = Val(J_grow.Text)
         ' An emptied box becomes 0 so that later arithmetic and the label have a number.
         If Len(J_grow.Text) = 0 Then
-            J_grow.Text = CStr(0)
+            J_grow.Text = "0"
         End If
         ' This normalises the text, for example "007" to "7". Setting Text to a different value
         ' raises this handler again.
